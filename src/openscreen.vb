@@ -1,0 +1,3 @@
+Public Class openscreen
+    Inherits System.Windows.Forms.Form
+End Class
