@@ -16,7 +16,6 @@ Public Class worksheetdisplay
         Panel1.Height = 35
 
         For Each c As Control In Panel1.Controls
-            Dim st As String = TypeName(c)
             If TypeName(c) = "Button" Then
                 Panel1.Controls.Clear()
                 Panel1.Controls.Remove(c)
