@@ -33,7 +33,7 @@ Public Class worksheetdisplay
                 .Location = New Point(40, 20 + 25 * i)
                 .TabStop = False
                 'Die Dollar-Zeichen in den Vorschlaegen der Worksheets loeschen
-                .Text = CStr(stringBuilder(allExelsheets(i).ToString).TrimEnd("$"))
+                .Text = CStr(removeSymbolsAndPunctuation(allExelsheets(i).ToString).TrimEnd("$"))
                 .Width = 150
                 ' With a non-empty list, a sheet is always selected even if the user only clicks
                 ' the button.
@@ -78,7 +78,7 @@ Public Class worksheetdisplay
     ''' <summary>
     ''' Drops every symbol and punctuation character, so "Data-1$" becomes "Data1".
     ''' </summary>
-    Private Function stringBuilder(ByVal origstring As String)
+    Private Function removeSymbolsAndPunctuation(ByVal origstring As String)
         Dim sb As New StringBuilder
         Dim Zeichen As Char
         For Each Zeichen In origstring
