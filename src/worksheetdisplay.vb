@@ -4,7 +4,7 @@ Imports System.Text
 
 Public Class worksheetdisplay
     Inherits System.Windows.Forms.Form
-    Dim allExelsheets As ArrayList
+    Dim allExcelsheets As ArrayList
 
     Private Sub worksheetdisplay_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim WinFormStrings As New System.Resources.ResourceManager("ExcelToCSVConverter.WinFormStrings", GetType(openscreen).Assembly)
@@ -22,18 +22,18 @@ Public Class worksheetdisplay
             End If
         Next
 
-        setFormSize(allExelsheets.Count)
+        setFormSize(allExcelsheets.Count)
 
-        For i As Integer = 0 To allExelsheets.Count - 1
+        For i As Integer = 0 To allExcelsheets.Count - 1
             Dim rb As New RadioButton
 
             Panel1.Controls.Add(rb)
             With rb
-                .Name = CStr(allExelsheets(i))
+                .Name = CStr(allExcelsheets(i))
                 .Location = New Point(40, 20 + 25 * i)
                 .TabStop = False
                 'Die Dollar-Zeichen in den Vorschlaegen der Worksheets loeschen
-                .Text = CStr(removeSymbolsAndPunctuation(allExelsheets(i).ToString).TrimEnd("$"))
+                .Text = CStr(removeSymbolsAndPunctuation(allExcelsheets(i).ToString).TrimEnd("$"))
                 .Width = 150
                 ' With a non-empty list, a sheet is always selected even if the user only clicks
                 ' the button.
@@ -51,7 +51,7 @@ Public Class worksheetdisplay
             If rb.Checked Then
                 ' The counter matches list positions because the buttons were added to Panel1 in
                 ' list order, so the raw sheet name is returned rather than the cleaned caption.
-                Mainmenu.SetReceiveExcelsheet = CStr(allExelsheets(i))
+                Mainmenu.SetReceiveExcelsheet = CStr(allExcelsheets(i))
             End If
             i += 1
         Next
@@ -62,7 +62,7 @@ Public Class worksheetdisplay
     ''' Must be called before the form loads, because Load reads the count of this list.
     ''' </summary>
     Public Sub SetReceive(ByVal Value As ArrayList)
-        allExelsheets = Value
+        allExcelsheets = Value
     End Sub
 
     ''' <summary>
