@@ -29,11 +29,11 @@ Public Class worksheetdisplay
 
             Panel1.Controls.Add(rb)
             With rb
-                .Name = CStr(allExcelsheets(i))
+                .Name = allExcelsheets(i)
                 .Location = New Point(40, 20 + 25 * i)
                 .TabStop = False
                 'Die Dollar-Zeichen in den Vorschlaegen der Worksheets loeschen
-                .Text = CStr(removeSymbolsAndPunctuation(allExcelsheets(i).ToString).TrimEnd("$"))
+                .Text = removeSymbolsAndPunctuation(allExcelsheets(i).ToString).TrimEnd("$")
                 .Width = 150
                 ' With a non-empty list, a sheet is always selected even if the user only clicks
                 ' the button.
@@ -51,7 +51,7 @@ Public Class worksheetdisplay
             If rb.Checked Then
                 ' The counter matches list positions because the buttons were added to Panel1 in
                 ' list order, so the raw sheet name is returned rather than the cleaned caption.
-                Mainmenu.SetReceiveExcelsheet = CStr(allExcelsheets(i))
+                Mainmenu.SetReceiveExcelsheet = allExcelsheets(i)
             End If
             i += 1
         Next
@@ -70,7 +70,7 @@ Public Class worksheetdisplay
     ''' height of 225 and a panel height of 110.
     ''' </summary>
     Private Sub setFormSize(ByVal numberofworksheets)
-        For i As Integer = 1 To CInt(numberofworksheets)
+        For i As Integer = 1 To numberofworksheets
             Me.Height = Me.Height + 20
             Panel1.Height = Panel1.Height + 25
         Next
